@@ -1,0 +1,55 @@
+Partial Public Class Pharmacy_PaymentMode
+    Inherits Page
+
+    Protected WithEvents Head1 As HtmlHead
+    Protected WithEvents form1 As HtmlForm
+    Protected WithEvents ScriptManager1 As ScriptManager
+    Protected WithEvents divLoadMessage As UpdateProgress
+    Protected WithEvents UpdatePanel1 As UpdatePanel
+    Protected WithEvents hdncardno As HtmlInputHidden
+    Protected WithEvents hdncardname As HtmlInputHidden
+    Protected WithEvents hdnexpiry As HtmlInputHidden
+    Protected WithEvents hdnreceipt As HtmlInputHidden
+    Protected WithEvents lblPatPayable As HtmlGenericControl
+    Protected WithEvents txtPatpay As HtmlInputText
+    Protected WithEvents txtCashAmt As HtmlInputText
+    Protected WithEvents txtcashsettled As HtmlInputText
+    Protected WithEvents txttotalsettled As HtmlInputText
+    Protected WithEvents lblreturn As Label
+    Protected WithEvents txtreturnamt As HtmlInputText
+    Protected WithEvents txtChequeDDAmt As HtmlInputText
+    Protected WithEvents ddlBankpymt As DropDownList
+    Protected WithEvents txtInstrumentNo As TextBox
+    Protected WithEvents txtDateOnInstrument As TextBox
+    Protected WithEvents txtBankName As TextBox
+    Protected WithEvents ddlBank As DropDownList
+    Protected WithEvents txtaccountno As TextBox
+    Protected WithEvents txtCardAmt As HtmlInputText
+    Protected WithEvents txtCardNo As TextBox
+    Protected WithEvents txtCreditCardName As TextBox
+    Protected WithEvents txtCardExpDate As TextBox
+    Protected WithEvents txtReceiptNo As TextBox
+    Protected WithEvents txtauthcode As TextBox
+    Protected WithEvents ddlSwipe As DropDownList
+    Protected WithEvents hidDecimal As HiddenField
+    Protected WithEvents hfswaipeMachineCode As HiddenField
+    Protected WithEvents hfswcode As HtmlInputHidden
+    Protected WithEvents hdnswipe As HtmlInputHidden
+    Protected WithEvents partpaylblPtpay As HtmlGenericControl
+    Protected WithEvents partpaylblpending As HtmlGenericControl
+    Protected WithEvents partpaycmbcust As HtmlSelect
+    Protected WithEvents partpaytxtInvno As HtmlInputText
+    Protected WithEvents partpaytxtInvdate As HtmlInputText
+    Protected WithEvents partpaytxtcash As HtmlInputText
+    Protected WithEvents partpaycmbbkpymt As HtmlSelect
+    Protected WithEvents partpaytxtchq As HtmlInputText
+    Protected WithEvents partpaytxtchqdate As HtmlInputText
+    Protected WithEvents partpaytxtcredit As HtmlInputText
+    Protected WithEvents partpaytxtchqno As HtmlInputText
+    Protected WithEvents partpaytxtAcccntno As HtmlInputText
+    Protected WithEvents partpaytxtbank As HtmlInputText
+    Protected WithEvents partpaytxtcardnm As HtmlInputText
+    Protected WithEvents partpaytxtcardExpdate As HtmlInputText
+    Protected WithEvents partpaycmbdepbank As HtmlSelect
+    Protected WithEvents partpayswipe As HtmlSelect
+End Class
