@@ -48,4 +48,21 @@ Public Class PaymentModeTests
         Assert.Equal(HttpStatusCode.InternalServerError, response.StatusCode)
         Assert.Contains("A potentially dangerous Request.QueryString value was detected", response.Content.ReadAsStringAsync().Result)
     End Sub
+
+    <Fact>
+    Public Sub CardAmountAndNumber_TakeDigitsAndThePointOnly()
+        Dim service = ChromeDriverService.CreateDefaultService("/usr/bin", "chromedriver")
+        Dim options As New ChromeOptions() With {.BinaryLocation = "/usr/bin/chromium"}
+        options.AddArguments("--headless", "--no-sandbox", "--disable-gpu", "--disable-background-networking", "--disable-component-update", "--disable-sync", "--no-first-run")
+        Using driver As New ChromeDriver(service, options)
+            driver.Navigate().GoToUrl(site.BaseUrl & "?amt=125.50")
+            Dim cardAmount = driver.FindElement(By.Id("txtCardAmt"))
+            cardAmount.Clear()
+            cardAmount.SendKeys("12a.5")
+            Assert.Equal("12.5", cardAmount.GetDomProperty("value"))
+            Dim cardNo = driver.FindElement(By.Id("txtCardNo"))
+            cardNo.SendKeys("4111-1111")
+            Assert.Equal("41111111", cardNo.GetDomProperty("value"))
+        End Using
+    End Sub
 End Class
