@@ -3,13 +3,12 @@
 set -e
 cd "$(dirname "$0")"
 PORT=${PORT:-8080}
-FASTCGI_PORT=${FASTCGI_PORT:-$((PORT + 1))}
+FASTCGI_PORT=$((PORT + 1))
 dotnet build src/App.vbproj -nologo -v q --disable-build-servers
 run=$(mktemp -d)
 cat > "$run/nginx.conf" <<CONF
 daemon off;
 pid $run/nginx.pid;
-error_log $run/error.log;
 events {}
 http {
     access_log off;
